@@ -89,7 +89,7 @@ Partial Class Form1
         'BookBindingSource
         '
         Me.BookBindingSource.DataMember = "Book"
-        Me.BookBindingSource.DataSource = Me.VDBShelvesDataSetBindingSource
+        Me.BookBindingSource.DataSource = Me.VDBShelvesDataSet
         '
         'BookTableAdapter
         '
