@@ -5,8 +5,8 @@ Public Class Form2
 
     End Sub
 
-    ' The grid's own new-row line is off, and the row is added to the table, not through AddNew:
-    ' Mono's DataGridView fails on the first and shows a second, empty row for the second.
+    ' Books are added here, not on the grid's new-row line, which Mono's DataGridView empties and crashes on;
+    ' and straight to the table, not through AddNew, whose row Mono's grid shows twice.
     Private Sub NuovoButton_Click(sender As Object, e As EventArgs) Handles NuovoButton.Click
         Me.VDBShelvesDataSet.Book.Rows.Add(Me.VDBShelvesDataSet.Book.NewRow())
         Me.BookBindingSource.MoveLast()
